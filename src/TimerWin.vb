@@ -274,10 +274,11 @@ Public Class TimerWin
         ' "Cross-X". A name containing "(" would be cut short.
         Dim OpBackName = Mid(OpBack, 9, InStr(OpBack, "(") - 10)
         ' The current speech is stored before the saved one is restored, so clicking again swaps
-        ' between the two.
+        ' between the two. As in TimeSet, the caption is set first, so Disp_TextChanged sees the
+        ' restored speech and not the one being left.
         If Disp.Text <> "0:00" Then oBack.Text = "Back to " + Text + " (" + Disp.Text + ")"
-        Disp.Text = Mid(OpBack, InStr(OpBack, "(") + 1, InStr(OpBack, ")") - InStr(OpBack, "(") - 1)
         Text = OpBackName
+        Disp.Text = Mid(OpBack, InStr(OpBack, "(") + 1, InStr(OpBack, ")") - InStr(OpBack, "(") - 1)
         Select Case OpBackName
             Case "Aff Prep"
                 Disp.ForeColor = AffP.BackColor
