@@ -501,7 +501,7 @@ Public Class TimerWin
             Menubar.Visible = True
         End If
         ' Restores the square window, then zeroes the width so a later call leaves the size alone.
-        If prevWidth > 200 Then
+        If prevWidth > 0 Then
             Width = prevWidth
             Height = prevWidth
             prevWidth = 0
