@@ -234,10 +234,10 @@ Public Class TimerWin
     End Sub
     Private Sub Disp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Disp.TextChanged
         For i = 1 To 255
-            ' And binds tighter than Or, so characters below "0" are always stripped, and those
-            ' above ":" are stripped when present; only digits and ":" survive. Assigning
+            ' A character below "0" or above ":" is stripped only when present, so only digits
+            ' and ":" survive and an empty display is never assigned Replace's Nothing. Assigning
             ' Disp.Text re-enters this handler, which stops once nothing is left to remove.
-            If (i < Asc("0") Or i > Asc(":") And InStr(Disp.Text, Chr(i))) Then 'nondigits
+            If (i < Asc("0") Or i > Asc(":")) And InStr(Disp.Text, Chr(i)) Then 'nondigits
                 Disp.Text = Replace(Disp.Text, Chr(i), "")
             End If
         Next

@@ -114,6 +114,18 @@ Public Class TimerWinTests
         Assert.Equal(shown, f.Disp.Text)
     End Sub
 
+    <Fact>
+    Public Sub TypedTime_EmptyOrLetterLeavesAnEmptyDisplay()
+        Dim f = Main()
+        f.Disp.Text = ""
+        Assert.Equal("", f.Disp.Text)
+        f.Disp.Text = "x"
+        Assert.Equal("", f.Disp.Text)
+        f.Disp.Text = "45"
+        f.Start.PerformClick()
+        Assert.Equal("0:45", f.Disp.Text)
+    End Sub
+
     <Theory>
     <InlineData("bC", "Cross-X", "3:00")>
     <InlineData("bX", "Constructive", "9:00")>
