@@ -45,7 +45,7 @@ Public Class TimerWin
                 Start.Image = My.Resources.go1
                 If oAB.Checked Then My.Computer.Audio.Play(My.Resources.beep_final, AudioPlayMode.Background)
                 If oAV.Checked Then My.Computer.Audio.Play(My.Resources._000, AudioPlayMode.Background)
-                If oAF.Checked Then MsgBox("Time up!", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.SystemModal, )
+                If oAF.Checked Then MsgBox("Time up!", MsgBoxStyle.Critical + MsgBoxStyle.SystemModal, )
             End If
             ' The next speech is loaded whether or not the stop option is checked. TimeSet stops a
             ' running timer, so counting always ends here.
