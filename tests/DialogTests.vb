@@ -38,13 +38,13 @@ Public Class DialogTests
         Assert.True(a.Visible)
         Assert.Equal(48, a.LogoPictureBox.Image.Width)
         Assert.Contains("debate timer", a.TextBox1.Text)
-        Dim before = IO.Directory.GetFiles(IO.Path.GetTempPath(), "*.txt")
+        Dim written = IO.Path.Combine(IO.Path.GetTempPath(), "d8timer license.txt")
+        IO.File.Delete(written)
         Try
             a.License.PerformClick()
         Catch ex As ComponentModel.Win32Exception
             ' Mono's Process.Start refuses a file that is not executable; the file is written first.
         End Try
-        Dim written = IO.Directory.GetFiles(IO.Path.GetTempPath(), "*.txt").Except(before).Single()
         Assert.Equal(Global.d8timer.My.Resources.license, IO.File.ReadAllText(written))
         IO.File.Delete(written)
         a.OK.PerformClick()
