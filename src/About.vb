@@ -8,7 +8,7 @@ Public NotInheritable Class About
         ' fixed, so each click rewrites the same file rather than leaving new ones behind.
         Dim licencia As String = My.Computer.FileSystem.CombinePath(My.Computer.FileSystem.SpecialDirectories.Temp, My.Application.Info.AssemblyName + " license.txt")
         ' False overwrites rather than appends.
-        My.Computer.FileSystem.WriteAllText(licencia, [My].Resources.license.ToString, False)
+        My.Computer.FileSystem.WriteAllText(licencia, My.Resources.license, False)
         System.Diagnostics.Process.Start(licencia)
     End Sub
 End Class
