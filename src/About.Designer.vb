@@ -29,7 +29,7 @@ Partial Class About
         Me.LabelCompanyName = New System.Windows.Forms.Label
         Me.LogoPictureBox = New System.Windows.Forms.PictureBox
         Me.OK = New System.Windows.Forms.Button
-        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.TextBoxDescription = New System.Windows.Forms.TextBox
         Me.License = New System.Windows.Forms.Button
         CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -101,16 +101,16 @@ Partial Class About
         Me.OK.Text = "Ok"
         Me.OK.UseVisualStyleBackColor = True
         '
-        'TextBox1
+        'TextBoxDescription
         '
-        Me.TextBox1.Location = New System.Drawing.Point(9, 94)
-        Me.TextBox1.Multiline = True
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ReadOnly = True
-        Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.TextBox1.Size = New System.Drawing.Size(281, 134)
-        Me.TextBox1.TabIndex = 13
-        Me.TextBox1.Text = resources.GetString("TextBox1.Text")
+        Me.TextBoxDescription.Location = New System.Drawing.Point(9, 94)
+        Me.TextBoxDescription.Multiline = True
+        Me.TextBoxDescription.Name = "TextBoxDescription"
+        Me.TextBoxDescription.ReadOnly = True
+        Me.TextBoxDescription.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TextBoxDescription.Size = New System.Drawing.Size(281, 134)
+        Me.TextBoxDescription.TabIndex = 13
+        Me.TextBoxDescription.Text = resources.GetString("TextBoxDescription.Text")
         '
         'License
         '
@@ -128,7 +128,7 @@ Partial Class About
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(294, 272)
         Me.Controls.Add(Me.License)
-        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.TextBoxDescription)
         Me.Controls.Add(Me.OK)
         Me.Controls.Add(Me.LabelProductName)
         Me.Controls.Add(Me.LabelVersion)
@@ -155,7 +155,6 @@ Partial Class About
     Friend WithEvents LabelCompanyName As System.Windows.Forms.Label
     Friend WithEvents LogoPictureBox As System.Windows.Forms.PictureBox
     Friend WithEvents OK As System.Windows.Forms.Button
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents License As System.Windows.Forms.Button
 
 End Class

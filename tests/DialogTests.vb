@@ -37,7 +37,7 @@ Public Class DialogTests
         Dim a = Global.d8timer.My.MyProject.Forms.About
         Assert.True(a.Visible)
         Assert.Equal(48, a.LogoPictureBox.Image.Width)
-        Assert.Contains("debate timer", a.TextBox1.Text)
+        Assert.Contains("debate timer", a.TextBoxDescription.Text)
         Dim written = IO.Path.Combine(IO.Path.GetTempPath(), "d8timer license.txt")
         IO.File.Delete(written)
         Try
