@@ -41,7 +41,7 @@ Partial Class TimerWin
         Me.DispContext = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.Menubar = New System.Windows.Forms.MenuStrip()
         Me.AlertsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PrepTimesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.p600 = New System.Windows.Forms.ToolStripMenuItem()
         Me.p500 = New System.Windows.Forms.ToolStripMenuItem()
         Me.p400 = New System.Windows.Forms.ToolStripMenuItem()
@@ -51,7 +51,7 @@ Partial Class TimerWin
         Me.p100 = New System.Windows.Forms.ToolStripMenuItem()
         Me.p030 = New System.Windows.Forms.ToolStripMenuItem()
         Me.p000 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ConstructivesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.c600 = New System.Windows.Forms.ToolStripMenuItem()
         Me.c500 = New System.Windows.Forms.ToolStripMenuItem()
         Me.c400 = New System.Windows.Forms.ToolStripMenuItem()
@@ -61,7 +61,7 @@ Partial Class TimerWin
         Me.c100 = New System.Windows.Forms.ToolStripMenuItem()
         Me.c030 = New System.Windows.Forms.ToolStripMenuItem()
         Me.c000 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RebuttalsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.r500 = New System.Windows.Forms.ToolStripMenuItem()
         Me.r400 = New System.Windows.Forms.ToolStripMenuItem()
         Me.r300 = New System.Windows.Forms.ToolStripMenuItem()
@@ -70,7 +70,7 @@ Partial Class TimerWin
         Me.r100 = New System.Windows.Forms.ToolStripMenuItem()
         Me.r030 = New System.Windows.Forms.ToolStripMenuItem()
         Me.r000 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CrossXToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.x200 = New System.Windows.Forms.ToolStripMenuItem()
         Me.x130 = New System.Windows.Forms.ToolStripMenuItem()
         Me.x100 = New System.Windows.Forms.ToolStripMenuItem()
@@ -80,14 +80,14 @@ Partial Class TimerWin
         Me.oAF = New System.Windows.Forms.ToolStripMenuItem()
         Me.oAB = New System.Windows.Forms.ToolStripMenuItem()
         Me.oAV = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TimeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.oSwitch = New System.Windows.Forms.ToolStripMenuItem()
         Me.oConfig = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.oReset = New System.Windows.Forms.ToolStripMenuItem()
         Me.oTU = New System.Windows.Forms.ToolStripMenuItem()
         Me.oBack = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WindowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.oWT = New System.Windows.Forms.ToolStripMenuItem()
         Me.oWS = New System.Windows.Forms.ToolStripMenuItem()
         Me.oWR = New System.Windows.Forms.ToolStripMenuItem()
@@ -189,7 +189,7 @@ Partial Class TimerWin
         'NegPContext
         '
         Me.NegPContext.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NegPMinus, Me.NegPReset})
-        Me.NegPContext.Name = "ContextMenuStrip1"
+        Me.NegPContext.Name = "NegPContext"
         Me.NegPContext.Size = New System.Drawing.Size(155, 48)
         '
         'NegPMinus
@@ -226,7 +226,7 @@ Partial Class TimerWin
         'AffPContext
         '
         Me.AffPContext.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AffPMinus, Me.AffPReset})
-        Me.AffPContext.Name = "ContextMenuStrip1"
+        Me.AffPContext.Name = "AffPContext"
         Me.AffPContext.Size = New System.Drawing.Size(149, 48)
         '
         'AffPMinus
@@ -290,7 +290,7 @@ Partial Class TimerWin
         Me.Menubar.Dock = System.Windows.Forms.DockStyle.None
         Me.Menubar.Font = New System.Drawing.Font("Tahoma", 9.0!)
         Me.Menubar.GripMargin = New System.Windows.Forms.Padding(0)
-        Me.Menubar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AlertsToolStripMenuItem, Me.OptionsToolStripMenuItem, Me.ToolStripMenuItem2})
+        Me.Menubar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AlertsToolStripMenuItem, Me.TimeToolStripMenuItem, Me.WindowToolStripMenuItem})
         Me.Menubar.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.Menubar.Location = New System.Drawing.Point(0, 150)
         Me.Menubar.Name = "Menubar"
@@ -301,17 +301,17 @@ Partial Class TimerWin
         '
         'AlertsToolStripMenuItem
         '
-        Me.AlertsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem3, Me.ToolStripMenuItem8, Me.ToolStripMenuItem4, Me.ToolStripSeparator1, Me.oAF, Me.oAB, Me.oAV})
+        Me.AlertsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrepTimesToolStripMenuItem, Me.ConstructivesToolStripMenuItem, Me.RebuttalsToolStripMenuItem, Me.CrossXToolStripMenuItem, Me.ToolStripSeparator1, Me.oAF, Me.oAB, Me.oAV})
         Me.AlertsToolStripMenuItem.Name = "AlertsToolStripMenuItem"
         Me.AlertsToolStripMenuItem.Size = New System.Drawing.Size(50, 18)
         Me.AlertsToolStripMenuItem.Text = "Alerts"
         '
-        'ToolStripMenuItem1
+        'PrepTimesToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.p600, Me.p500, Me.p400, Me.p300, Me.p200, Me.p130, Me.p100, Me.p030, Me.p000})
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem1.Text = "Prep Times"
+        Me.PrepTimesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.p600, Me.p500, Me.p400, Me.p300, Me.p200, Me.p130, Me.p100, Me.p030, Me.p000})
+        Me.PrepTimesToolStripMenuItem.Name = "PrepTimesToolStripMenuItem"
+        Me.PrepTimesToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.PrepTimesToolStripMenuItem.Text = "Prep Times"
         '
         'p600
         '
@@ -384,12 +384,12 @@ Partial Class TimerWin
         Me.p000.Size = New System.Drawing.Size(99, 22)
         Me.p000.Text = "0:00"
         '
-        'ToolStripMenuItem3
+        'ConstructivesToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.c600, Me.c500, Me.c400, Me.c300, Me.c200, Me.c130, Me.c100, Me.c030, Me.c000})
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem3.Text = "Constructives"
+        Me.ConstructivesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.c600, Me.c500, Me.c400, Me.c300, Me.c200, Me.c130, Me.c100, Me.c030, Me.c000})
+        Me.ConstructivesToolStripMenuItem.Name = "ConstructivesToolStripMenuItem"
+        Me.ConstructivesToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ConstructivesToolStripMenuItem.Text = "Constructives"
         '
         'c600
         '
@@ -460,12 +460,12 @@ Partial Class TimerWin
         Me.c000.Size = New System.Drawing.Size(99, 22)
         Me.c000.Text = "0:00"
         '
-        'ToolStripMenuItem8
+        'RebuttalsToolStripMenuItem
         '
-        Me.ToolStripMenuItem8.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.r500, Me.r400, Me.r300, Me.r200, Me.r130, Me.r100, Me.r030, Me.r000})
-        Me.ToolStripMenuItem8.Name = "ToolStripMenuItem8"
-        Me.ToolStripMenuItem8.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem8.Text = "Rebuttals"
+        Me.RebuttalsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.r500, Me.r400, Me.r300, Me.r200, Me.r130, Me.r100, Me.r030, Me.r000})
+        Me.RebuttalsToolStripMenuItem.Name = "RebuttalsToolStripMenuItem"
+        Me.RebuttalsToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.RebuttalsToolStripMenuItem.Text = "Rebuttals"
         '
         'r500
         '
@@ -529,12 +529,12 @@ Partial Class TimerWin
         Me.r000.Size = New System.Drawing.Size(99, 22)
         Me.r000.Text = "0:00"
         '
-        'ToolStripMenuItem4
+        'CrossXToolStripMenuItem
         '
-        Me.ToolStripMenuItem4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.x200, Me.x130, Me.x100, Me.x030, Me.x000})
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem4.Text = "Cross-X"
+        Me.CrossXToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.x200, Me.x130, Me.x100, Me.x030, Me.x000})
+        Me.CrossXToolStripMenuItem.Name = "CrossXToolStripMenuItem"
+        Me.CrossXToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.CrossXToolStripMenuItem.Text = "Cross-X"
         '
         'x200
         '
@@ -601,12 +601,12 @@ Partial Class TimerWin
         Me.oAV.Size = New System.Drawing.Size(152, 22)
         Me.oAV.Text = "Voice Alert"
         '
-        'OptionsToolStripMenuItem
+        'TimeToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.oSwitch, Me.oConfig, Me.ToolStripSeparator2, Me.oReset, Me.oTU, Me.oBack})
-        Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
-        Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(46, 18)
-        Me.OptionsToolStripMenuItem.Text = "Time"
+        Me.TimeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.oSwitch, Me.oConfig, Me.ToolStripSeparator2, Me.oReset, Me.oTU, Me.oBack})
+        Me.TimeToolStripMenuItem.Name = "TimeToolStripMenuItem"
+        Me.TimeToolStripMenuItem.Size = New System.Drawing.Size(46, 18)
+        Me.TimeToolStripMenuItem.Text = "Time"
         '
         'oSwitch
         '
@@ -644,12 +644,12 @@ Partial Class TimerWin
         Me.oBack.Size = New System.Drawing.Size(225, 22)
         Me.oBack.Text = "Back to Cross-X (3:00)"
         '
-        'ToolStripMenuItem2
+        'WindowToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.oWT, Me.oWS, Me.oWR, Me.ToolStripSeparator3, Me.oAbout})
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(64, 18)
-        Me.ToolStripMenuItem2.Text = "Window"
+        Me.WindowToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.oWT, Me.oWS, Me.oWR, Me.ToolStripSeparator3, Me.oAbout})
+        Me.WindowToolStripMenuItem.Name = "WindowToolStripMenuItem"
+        Me.WindowToolStripMenuItem.Size = New System.Drawing.Size(64, 18)
+        Me.WindowToolStripMenuItem.Text = "Window"
         '
         'oWT
         '
@@ -730,8 +730,8 @@ Partial Class TimerWin
     Friend WithEvents Disp As System.Windows.Forms.TextBox
     Friend WithEvents Menubar As System.Windows.Forms.MenuStrip
     Friend WithEvents AlertsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TimeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RebuttalsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents r400 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents r300 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents r200 As System.Windows.Forms.ToolStripMenuItem
@@ -744,7 +744,7 @@ Partial Class TimerWin
     Friend WithEvents oConfig As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents oTU As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrepTimesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents p600 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents p500 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents p400 As System.Windows.Forms.ToolStripMenuItem
@@ -757,12 +757,12 @@ Partial Class TimerWin
     Friend WithEvents r130 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents r100 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents oBack As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents oWT As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents oWS As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents oWR As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConstructivesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents c600 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents c500 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents c400 As System.Windows.Forms.ToolStripMenuItem
@@ -775,7 +775,7 @@ Partial Class TimerWin
     Friend WithEvents oAbout As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DispContext As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents oReset As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CrossXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents x200 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents x130 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents x100 As System.Windows.Forms.ToolStripMenuItem
