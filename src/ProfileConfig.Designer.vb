@@ -22,18 +22,18 @@ Partial Class ProfileConfig
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Label1 = New System.Windows.Forms.Label
+        Me.p1clabel = New System.Windows.Forms.Label
         Me.p1plabel = New System.Windows.Forms.Label
-        Me.Label3 = New System.Windows.Forms.Label
-        Me.Label4 = New System.Windows.Forms.Label
+        Me.p1xlabel = New System.Windows.Forms.Label
+        Me.p1rlabel = New System.Windows.Forms.Label
         Me.buttonCancel = New System.Windows.Forms.Button
         Me.buttonOK = New System.Windows.Forms.Button
         Me.p1c = New System.Windows.Forms.NumericUpDown
         Me.p1p = New System.Windows.Forms.NumericUpDown
         Me.p1x = New System.Windows.Forms.NumericUpDown
         Me.p1r = New System.Windows.Forms.NumericUpDown
-        Me.Label5 = New System.Windows.Forms.Label
-        Me.Label6 = New System.Windows.Forms.Label
+        Me.p1label = New System.Windows.Forms.Label
+        Me.p2label = New System.Windows.Forms.Label
         Me.p2r = New System.Windows.Forms.NumericUpDown
         Me.p2x = New System.Windows.Forms.NumericUpDown
         Me.p2p = New System.Windows.Forms.NumericUpDown
@@ -49,15 +49,15 @@ Partial Class ProfileConfig
         CType(Me.p2c, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'Label1
+        'p1clabel
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Font = New System.Drawing.Font("Tahoma", 8.25!)
-        Me.Label1.Location = New System.Drawing.Point(7, 36)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(72, 13)
-        Me.Label1.TabIndex = 1
-        Me.Label1.Text = "Constructive:"
+        Me.p1clabel.AutoSize = True
+        Me.p1clabel.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.p1clabel.Location = New System.Drawing.Point(7, 36)
+        Me.p1clabel.Name = "p1clabel"
+        Me.p1clabel.Size = New System.Drawing.Size(72, 13)
+        Me.p1clabel.TabIndex = 1
+        Me.p1clabel.Text = "Constructive:"
         '
         'p1plabel
         '
@@ -69,25 +69,25 @@ Partial Class ProfileConfig
         Me.p1plabel.TabIndex = 4
         Me.p1plabel.Text = "Prep Time:"
         '
-        'Label3
+        'p1xlabel
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Font = New System.Drawing.Font("Tahoma", 8.25!)
-        Me.Label3.Location = New System.Drawing.Point(7, 88)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(48, 13)
-        Me.Label3.TabIndex = 6
-        Me.Label3.Text = "Cross-x:"
+        Me.p1xlabel.AutoSize = True
+        Me.p1xlabel.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.p1xlabel.Location = New System.Drawing.Point(7, 88)
+        Me.p1xlabel.Name = "p1xlabel"
+        Me.p1xlabel.Size = New System.Drawing.Size(48, 13)
+        Me.p1xlabel.TabIndex = 6
+        Me.p1xlabel.Text = "Cross-x:"
         '
-        'Label4
+        'p1rlabel
         '
-        Me.Label4.AutoSize = True
-        Me.Label4.Font = New System.Drawing.Font("Tahoma", 8.25!)
-        Me.Label4.Location = New System.Drawing.Point(7, 62)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(52, 13)
-        Me.Label4.TabIndex = 8
-        Me.Label4.Text = "Rebuttal:"
+        Me.p1rlabel.AutoSize = True
+        Me.p1rlabel.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.p1rlabel.Location = New System.Drawing.Point(7, 62)
+        Me.p1rlabel.Name = "p1rlabel"
+        Me.p1rlabel.Size = New System.Drawing.Size(52, 13)
+        Me.p1rlabel.TabIndex = 8
+        Me.p1rlabel.Text = "Rebuttal:"
         '
         'buttonCancel
         '
@@ -149,25 +149,25 @@ Partial Class ProfileConfig
         Me.p1r.TabIndex = 14
         Me.p1r.Value = New Decimal(New Integer() {6, 0, 0, 0})
         '
-        'Label5
+        'p1label
         '
-        Me.Label5.AutoSize = True
-        Me.Label5.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Label5.Location = New System.Drawing.Point(78, 12)
-        Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(52, 13)
-        Me.Label5.TabIndex = 15
-        Me.Label5.Text = "Primary"
+        Me.p1label.AutoSize = True
+        Me.p1label.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.p1label.Location = New System.Drawing.Point(78, 12)
+        Me.p1label.Name = "p1label"
+        Me.p1label.Size = New System.Drawing.Size(52, 13)
+        Me.p1label.TabIndex = 15
+        Me.p1label.Text = "Primary"
         '
-        'Label6
+        'p2label
         '
-        Me.Label6.AutoSize = True
-        Me.Label6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Label6.Location = New System.Drawing.Point(136, 12)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(67, 13)
-        Me.Label6.TabIndex = 24
-        Me.Label6.Text = "Secondary"
+        Me.p2label.AutoSize = True
+        Me.p2label.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.p2label.Location = New System.Drawing.Point(136, 12)
+        Me.p2label.Name = "p2label"
+        Me.p2label.Size = New System.Drawing.Size(67, 13)
+        Me.p2label.TabIndex = 24
+        Me.p2label.Text = "Secondary"
         '
         'p2r
         '
@@ -225,22 +225,22 @@ Partial Class ProfileConfig
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(204, 182)
         Me.Controls.Add(Me.buttonDefaults)
-        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.p2label)
         Me.Controls.Add(Me.p2r)
         Me.Controls.Add(Me.p2x)
         Me.Controls.Add(Me.p2p)
         Me.Controls.Add(Me.p2c)
-        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.p1label)
         Me.Controls.Add(Me.p1r)
         Me.Controls.Add(Me.p1x)
         Me.Controls.Add(Me.p1p)
         Me.Controls.Add(Me.p1c)
         Me.Controls.Add(Me.buttonOK)
         Me.Controls.Add(Me.buttonCancel)
-        Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.p1rlabel)
+        Me.Controls.Add(Me.p1xlabel)
         Me.Controls.Add(Me.p1plabel)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.p1clabel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -260,18 +260,18 @@ Partial Class ProfileConfig
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents p1clabel As System.Windows.Forms.Label
     Friend WithEvents p1plabel As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents p1xlabel As System.Windows.Forms.Label
+    Friend WithEvents p1rlabel As System.Windows.Forms.Label
     Friend WithEvents buttonCancel As System.Windows.Forms.Button
     Friend WithEvents buttonOK As System.Windows.Forms.Button
     Friend WithEvents p1c As System.Windows.Forms.NumericUpDown
     Friend WithEvents p1p As System.Windows.Forms.NumericUpDown
     Friend WithEvents p1x As System.Windows.Forms.NumericUpDown
     Friend WithEvents p1r As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents p1label As System.Windows.Forms.Label
+    Friend WithEvents p2label As System.Windows.Forms.Label
     Friend WithEvents p2r As System.Windows.Forms.NumericUpDown
     Friend WithEvents p2x As System.Windows.Forms.NumericUpDown
     Friend WithEvents p2p As System.Windows.Forms.NumericUpDown
